@@ -260,3 +260,615 @@ Public Class GetGajidtlCompletedEventArgs
         End Get
     End Property
 End Class
+
+Public Class RetrieveReportAbsenCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    Public ReadOnly Property Result() As System.Data.DataSet
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),System.Data.DataSet)
+        End Get
+    End Property
+End Class
+
+Public Class RetrieveReportnonsalaryCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    Public ReadOnly Property Result() As System.Data.DataSet
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),System.Data.DataSet)
+        End Get
+    End Property
+End Class
+
+Public Class GetpayrollCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    Public ReadOnly Property Result() As Boolean
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),Boolean)
+        End Get
+    End Property
+End Class
+
+Public Class RetrieveReportnonAbsenCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    Public ReadOnly Property Result() As System.Data.DataSet
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),System.Data.DataSet)
+        End Get
+    End Property
+End Class
+
+Public Class uiMstUpload_SaveAbsenCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    Public ReadOnly Property Result() As Boolean
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),Boolean)
+        End Get
+    End Property
+End Class
+
+Public Class uiMstAbsen_OpenRowDetilCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    Public ReadOnly Property Result() As System.Data.DataSet
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),System.Data.DataSet)
+        End Get
+    End Property
+End Class
+
+Public Class uiInputabsen_OpenRowDetilCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    Public ReadOnly Property Result() As System.Data.DataSet
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),System.Data.DataSet)
+        End Get
+    End Property
+End Class
+
+Public Class uiMstPremi_OpenRowDetilCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    Public ReadOnly Property Result() As System.Data.DataSet
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),System.Data.DataSet)
+        End Get
+    End Property
+End Class
+
+Public Class uiMstlembur_OpenRowDetilCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    Public ReadOnly Property Result() As System.Data.DataSet
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),System.Data.DataSet)
+        End Get
+    End Property
+End Class
+
+Public Class uiMstgaji_OpenRowDetilCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    Public ReadOnly Property Result() As System.Data.DataSet
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),System.Data.DataSet)
+        End Get
+    End Property
+End Class
+
+Public Class DataFillCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    Public ReadOnly Property Result() As System.Data.DataSet
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),System.Data.DataSet)
+        End Get
+    End Property
+End Class
+
+Public Class DataFillLimitCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    Public ReadOnly Property Result() As System.Data.DataSet
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),System.Data.DataSet)
+        End Get
+    End Property
+End Class
+
+Public Class DataFillPageCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    Public ReadOnly Property Result() As System.Data.DataSet
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),System.Data.DataSet)
+        End Get
+    End Property
+End Class
+
+Public Class DataFillUserParamCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    Public ReadOnly Property Result() As System.Data.DataSet
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),System.Data.DataSet)
+        End Get
+    End Property
+End Class
+
+Public Class uiInputAbsen_OpenRowHeaderCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    Public ReadOnly Property Result() As System.Data.DataSet
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),System.Data.DataSet)
+        End Get
+    End Property
+End Class
+
+Public Class uiMstsalary_OpenRowHeaderCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    Public ReadOnly Property Result() As System.Data.DataSet
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),System.Data.DataSet)
+        End Get
+    End Property
+End Class
+
+Public Class uiMstgaji_OpenRowHeaderCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    Public ReadOnly Property Result() As System.Data.DataSet
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),System.Data.DataSet)
+        End Get
+    End Property
+End Class
+
+Public Class uiMstPremi_OpenRowHeaderCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    Public ReadOnly Property Result() As System.Data.DataSet
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),System.Data.DataSet)
+        End Get
+    End Property
+End Class
+
+Public Class uiMstAbsen_OpenRowHeaderCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    Public ReadOnly Property Result() As System.Data.DataSet
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),System.Data.DataSet)
+        End Get
+    End Property
+End Class
+
+Public Class uiMstasuransi_OpenRowHeaderCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    Public ReadOnly Property Result() As System.Data.DataSet
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),System.Data.DataSet)
+        End Get
+    End Property
+End Class
+
+Public Class uiMstMpp_OpenRowHeaderCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    Public ReadOnly Property Result() As System.Data.DataSet
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),System.Data.DataSet)
+        End Get
+    End Property
+End Class
+
+Public Class uiMstSalary_SaveCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    Public ReadOnly Property Result() As Boolean
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),Boolean)
+        End Get
+    End Property
+End Class
+
+Public Class uiMstgaji_SaveCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    Public ReadOnly Property Result() As Boolean
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),Boolean)
+        End Get
+    End Property
+End Class
+
+Public Class uiMstMpp_SaveCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    Public ReadOnly Property Result() As Boolean
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),Boolean)
+        End Get
+    End Property
+End Class
+
+Public Class uiMstPremi_SaveCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    Public ReadOnly Property Result() As Boolean
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),Boolean)
+        End Get
+    End Property
+End Class
+
+Public Class uiMstAbsen_SaveCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    Public ReadOnly Property Result() As Boolean
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),Boolean)
+        End Get
+    End Property
+End Class
+
+Public Class uiInputabsen_SaveCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    Public ReadOnly Property Result() As Boolean
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),Boolean)
+        End Get
+    End Property
+End Class
+
+Public Class uiMstlembur_SaveCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    Public ReadOnly Property Result() As Boolean
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),Boolean)
+        End Get
+    End Property
+End Class
+
+Public Class uiMstAsuransi_SaveCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    Public ReadOnly Property Result() As Boolean
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),Boolean)
+        End Get
+    End Property
+End Class
+
+Public Class uiMstSalary_DeleteRowCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    Public ReadOnly Property Result() As Boolean
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),Boolean)
+        End Get
+    End Property
+End Class
+
+Public Class uiMstgaji_DeleteRowCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    Public ReadOnly Property Result() As Boolean
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),Boolean)
+        End Get
+    End Property
+End Class
+
+Public Class uiMstMpp_DeleteRowCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    Public ReadOnly Property Result() As Boolean
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),Boolean)
+        End Get
+    End Property
+End Class
+
+Public Class uiMstAsuransi_DeleteRowCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    Public ReadOnly Property Result() As Boolean
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),Boolean)
+        End Get
+    End Property
+End Class
+
+Public Class HelloWorldCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    Public ReadOnly Property Result() As String
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),String)
+        End Get
+    End Property
+End Class
